@@ -101,7 +101,7 @@ Public Class FormSeriale
     ''' </summary>
     Private Sub Butt_Back_Click(sender As Object, e As EventArgs) Handles Butt_Back.Click
         FrmSetup.Enabled = True
-            FrmSetup.Show()
+        FrmSetup.Show()
         FrmSetup.Focus()
         Me.Close()
 
